@@ -825,3 +825,268 @@ Public Class CreateForwardingContractQuery
         RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
     End Sub
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://arireg-rmp.x-road.ee/producer/")>  _
+Public Class CreateForwardingContractServiceResponse
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private requestField As CreateForwardingContractQuery
+    
+    Private responseField As CreateForwardingContractResponse
+    
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true, Order:=0)>  _
+    Public Property request() As CreateForwardingContractQuery
+        Get
+            Return Me.requestField
+        End Get
+        Set
+            Me.requestField = value
+            Me.RaisePropertyChanged("request")
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true, Order:=1)>  _
+    Public Property response() As CreateForwardingContractResponse
+        Get
+            Return Me.responseField
+        End Get
+        Set
+            Me.responseField = value
+            Me.RaisePropertyChanged("response")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://arireg-rmp.x-road.ee/producer/")>  _
+Public Class CreateForwardingContractResponse
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private statusField As String
+    
+    Private messageField As String
+    
+    <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+    Public Property status() As String
+        Get
+            Return Me.statusField
+        End Get
+        Set
+            Me.statusField = value
+            Me.RaisePropertyChanged("status")
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Order:=1)>  _
+    Public Property message() As String
+        Get
+            Return Me.messageField
+        End Get
+        Set
+            Me.messageField = value
+            Me.RaisePropertyChanged("message")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://arireg-rmp.x-road.ee/producer/")>  _
+Public Class TerminateForwardingContractService
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private requestField As TerminateForwardingContractQuery
+    
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true, Order:=0)>  _
+    Public Property request() As TerminateForwardingContractQuery
+        Get
+            Return Me.requestField
+        End Get
+        Set
+            Me.requestField = value
+            Me.RaisePropertyChanged("request")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://arireg-rmp.x-road.ee/producer/")>  _
+Public Class TerminateForwardingContractServiceResponse
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private requestField As TerminateForwardingContractQuery
+    
+    Private responseField As TerminateForwardingContractResponse
+    
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true, Order:=0)>  _
+    Public Property request() As TerminateForwardingContractQuery
+        Get
+            Return Me.requestField
+        End Get
+        Set
+            Me.requestField = value
+            Me.RaisePropertyChanged("request")
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true, Order:=1)>  _
+    Public Property response() As TerminateForwardingContractResponse
+        Get
+            Return Me.responseField
+        End Get
+        Set
+            Me.responseField = value
+            Me.RaisePropertyChanged("response")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://arireg-rmp.x-road.ee/producer/")>  _
+Public Class TerminateForwardingContractQuery
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private provider_codeField As String
+    
+    Private forwarder_regcodeField As String
+    
+    Private transfer_datetimeField As Date
+    
+    Private signatureField As String
+    
+    <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+    Public Property provider_code() As String
+        Get
+            Return Me.provider_codeField
+        End Get
+        Set
+            Me.provider_codeField = value
+            Me.RaisePropertyChanged("provider_code")
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(DataType:="integer", Order:=1)>  _
+    Public Property forwarder_regcode() As String
+        Get
+            Return Me.forwarder_regcodeField
+        End Get
+        Set
+            Me.forwarder_regcodeField = value
+            Me.RaisePropertyChanged("forwarder_regcode")
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Order:=2)>  _
+    Public Property transfer_datetime() As Date
+        Get
+            Return Me.transfer_datetimeField
+        End Get
+        Set
+            Me.transfer_datetimeField = value
+            Me.RaisePropertyChanged("transfer_datetime")
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Order:=3)>  _
+    Public Property signature() As String
+        Get
+            Return Me.signatureField
+        End Get
+        Set
+            Me.signatureField = value
+            Me.RaisePropertyChanged("signature")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://arireg-rmp.x-road.ee/producer/")>  _
+Public Class TerminateForwardingContractResponse
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private statusField As String
+    
+    Private messageField As String
+    
+    <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+    Public Property status() As String
+        Get
+            Return Me.statusField
+        End Get
+        Set
+            Me.statusField = value
+            Me.RaisePropertyChanged("status")
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Order:=1)>  _
+    Public Property message() As String
+        Get
+            Return Me.messageField
+        End Get
+        Set
+            Me.messageField = value
+            Me.RaisePropertyChanged("message")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class

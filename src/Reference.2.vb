@@ -135,6 +135,44 @@ Public Class TerminateForwardingContractService1
     End Sub
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+<System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+Public Class TerminateForwardingContractServiceResponse1
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://arireg-rmp.x-road.ee/producer/", Order:=0)>  _
+    Public TerminateForwardingContractServiceResponse As TerminateForwardingContractServiceResponse
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal TerminateForwardingContractServiceResponse As TerminateForwardingContractServiceResponse)
+        MyBase.New
+        Me.TerminateForwardingContractServiceResponse = TerminateForwardingContractServiceResponse
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+<System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+Public Class ForwardInvoiceService1
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://arireg-rmp.x-road.ee/producer/", Order:=0)>  _
+    Public ForwardInvoiceService As ForwardInvoiceService
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal ForwardInvoiceService As ForwardInvoiceService)
+        MyBase.New
+        Me.ForwardInvoiceService = ForwardInvoiceService
+    End Sub
+End Class
+
 ''' <summary>
 ''' Reply envelope for the forwarding call without the _v2 suffix. It is kept separate from the
 ''' _v2 reply because the two payload types differ.
@@ -198,6 +236,44 @@ Public Class GetInvoiceServiceResponse1
     Public Sub New(ByVal GetInvoiceServiceResponse As GetInvoiceServiceResponse)
         MyBase.New
         Me.GetInvoiceServiceResponse = GetInvoiceServiceResponse
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+<System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+Public Class ReceiveInvoiceService1
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://arireg-rmp.x-road.ee/producer/", Order:=0)>  _
+    Public ReceiveInvoiceService As ReceiveInvoiceService
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal ReceiveInvoiceService As ReceiveInvoiceService)
+        MyBase.New
+        Me.ReceiveInvoiceService = ReceiveInvoiceService
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0")>  _
+<System.Diagnostics.DebuggerStepThroughAttribute()>  _
+<System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+<System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+Public Class ReceiveInvoiceServiceResponse1
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://arireg-rmp.x-road.ee/producer/", Order:=0)>  _
+    Public ReceiveInvoiceServiceResponse As ReceiveInvoiceServiceResponse
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal ReceiveInvoiceServiceResponse As ReceiveInvoiceServiceResponse)
+        MyBase.New
+        Me.ReceiveInvoiceServiceResponse = ReceiveInvoiceServiceResponse
     End Sub
 End Class
 
@@ -457,6 +533,118 @@ Public Class listMethodsResponse
     End Sub
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x-road.ee/xsd/x-road.xsd")>  _
+Public Class hdrstd
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x-road.ee/xsd/x-road.xsd")>  _
+Public Class unitRepresent
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x-road.ee/xsd/x-road.xsd")>  _
+Public Class legacy_response
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x-road.ee/xsd/x-road.xsd")>  _
+Public Class invalidInput
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x-road.ee/xsd/x-road.xsd")>  _
+Public Class unitValid
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x-road.ee/xsd/x-road.xsd")>  _
+Public Class unitValidResponse
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://x-road.ee/xsd/x-road.xsd")>  _
+Public Class unitRepresentResponse
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
 ''' <summary>
 ''' Data type carried by ForwardInvoiceService_v2Response1. It holds both the query and the
 ''' result of a v2 forward in one object.
@@ -514,4 +702,51 @@ Public Class ForwardInvoiceService_v2Response
     Protected Sub RaisePropertyChanged(ByVal propertyName As String)
         RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
     End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://arireg-rmp.x-road.ee/producer/")>  _
+Public Class ForwardInvoiceService_v2
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private requestField As ForwardInvoiceQuery_v2
+    
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true, Order:=0)>  _
+    Public Property request() As ForwardInvoiceQuery_v2
+        Get
+            Return Me.requestField
+        End Get
+        Set
+            Me.requestField = value
+            Me.RaisePropertyChanged("request")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://arireg-rmp.x-road.ee/producer/")>  _
+Public Class ForwardInvoiceQuery_v2
+    Inherits ForwardInvoiceQuery
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://arireg-rmp.x-road.ee/producer/")>  _
+Public Class ForwardInvoiceResponse_v2
+    Inherits ForwardInvoiceResponse
 End Class

@@ -929,3 +929,429 @@ Partial Public Class Invoice
         End If
     End Sub
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://arireg-rmp.x-road.ee/producer/")>  _
+Partial Public Class GetInvoiceService
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private requestField As GetInvoiceQuery
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true, Order:=0)>  _
+    Public Property request() As GetInvoiceQuery
+        Get
+            Return Me.requestField
+        End Get
+        Set
+            Me.requestField = value
+            Me.RaisePropertyChanged("request")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        Dim handler As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+        If (Not (handler) Is Nothing) Then
+            handler(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End If
+    End Sub
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://arireg-rmp.x-road.ee/producer/")>  _
+Partial Public Class GetInvoiceServiceResponse
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private requestField As GetInvoiceQuery
+    
+    Private responseField As GetInvoiceResponse
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true, Order:=0)>  _
+    Public Property request() As GetInvoiceQuery
+        Get
+            Return Me.requestField
+        End Get
+        Set
+            Me.requestField = value
+            Me.RaisePropertyChanged("request")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true, Order:=1)>  _
+    Public Property response() As GetInvoiceResponse
+        Get
+            Return Me.responseField
+        End Get
+        Set
+            Me.responseField = value
+            Me.RaisePropertyChanged("response")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        Dim handler As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+        If (Not (handler) Is Nothing) Then
+            handler(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End If
+    End Sub
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://arireg-rmp.x-road.ee/producer/")>  _
+Partial Public Class GetInvoiceQuery
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private provider_codeField As String
+    
+    Private invoice_idField As String
+    
+    Private transfer_datetimeField As Date
+    
+    Private signatureField As String
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+    Public Property provider_code() As String
+        Get
+            Return Me.provider_codeField
+        End Get
+        Set
+            Me.provider_codeField = value
+            Me.RaisePropertyChanged("provider_code")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(DataType:="integer", Order:=1)>  _
+    Public Property invoice_id() As String
+        Get
+            Return Me.invoice_idField
+        End Get
+        Set
+            Me.invoice_idField = value
+            Me.RaisePropertyChanged("invoice_id")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(Order:=2)>  _
+    Public Property transfer_datetime() As Date
+        Get
+            Return Me.transfer_datetimeField
+        End Get
+        Set
+            Me.transfer_datetimeField = value
+            Me.RaisePropertyChanged("transfer_datetime")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(Order:=3)>  _
+    Public Property signature() As String
+        Get
+            Return Me.signatureField
+        End Get
+        Set
+            Me.signatureField = value
+            Me.RaisePropertyChanged("signature")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        Dim handler As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+        If (Not (handler) Is Nothing) Then
+            handler(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End If
+    End Sub
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://arireg-rmp.x-road.ee/producer/")>  _
+Partial Public Class GetInvoiceResponse
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private statusField As String
+    
+    Private messageField As String
+    
+    Private invoiceField As Invoice
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+    Public Property status() As String
+        Get
+            Return Me.statusField
+        End Get
+        Set
+            Me.statusField = value
+            Me.RaisePropertyChanged("status")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true, Order:=1)>  _
+    Public Property message() As String
+        Get
+            Return Me.messageField
+        End Get
+        Set
+            Me.messageField = value
+            Me.RaisePropertyChanged("message")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true, Order:=2)>  _
+    Public Property invoice() As Invoice
+        Get
+            Return Me.invoiceField
+        End Get
+        Set
+            Me.invoiceField = value
+            Me.RaisePropertyChanged("invoice")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        Dim handler As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+        If (Not (handler) Is Nothing) Then
+            handler(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End If
+    End Sub
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://arireg-rmp.x-road.ee/producer/")>  _
+Partial Public Class ReceiveInvoiceService
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private requestField As ReceiveInvoiceQuery
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true, Order:=0)>  _
+    Public Property request() As ReceiveInvoiceQuery
+        Get
+            Return Me.requestField
+        End Get
+        Set
+            Me.requestField = value
+            Me.RaisePropertyChanged("request")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        Dim handler As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+        If (Not (handler) Is Nothing) Then
+            handler(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End If
+    End Sub
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://arireg-rmp.x-road.ee/producer/")>  _
+Partial Public Class ReceiveInvoiceServiceResponse
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private requestField As ReceiveInvoiceQuery
+    
+    Private responseField As ReceiveInvoiceResponse
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true, Order:=0)>  _
+    Public Property request() As ReceiveInvoiceQuery
+        Get
+            Return Me.requestField
+        End Get
+        Set
+            Me.requestField = value
+            Me.RaisePropertyChanged("request")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true, Order:=1)>  _
+    Public Property response() As ReceiveInvoiceResponse
+        Get
+            Return Me.responseField
+        End Get
+        Set
+            Me.responseField = value
+            Me.RaisePropertyChanged("response")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        Dim handler As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+        If (Not (handler) Is Nothing) Then
+            handler(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End If
+    End Sub
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://arireg-rmp.x-road.ee/producer/")>  _
+Partial Public Class ReceiveInvoiceQuery
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private provider_codeField As String
+    
+    Private invoice_idField As String
+    
+    Private transfer_datetimeField As Date
+    
+    Private signatureField As String
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+    Public Property provider_code() As String
+        Get
+            Return Me.provider_codeField
+        End Get
+        Set
+            Me.provider_codeField = value
+            Me.RaisePropertyChanged("provider_code")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(DataType:="integer", Order:=1)>  _
+    Public Property invoice_id() As String
+        Get
+            Return Me.invoice_idField
+        End Get
+        Set
+            Me.invoice_idField = value
+            Me.RaisePropertyChanged("invoice_id")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(Order:=2)>  _
+    Public Property transfer_datetime() As Date
+        Get
+            Return Me.transfer_datetimeField
+        End Get
+        Set
+            Me.transfer_datetimeField = value
+            Me.RaisePropertyChanged("transfer_datetime")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(Order:=3)>  _
+    Public Property signature() As String
+        Get
+            Return Me.signatureField
+        End Get
+        Set
+            Me.signatureField = value
+            Me.RaisePropertyChanged("signature")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        Dim handler As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+        If (Not (handler) Is Nothing) Then
+            handler(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End If
+    End Sub
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3761.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://arireg-rmp.x-road.ee/producer/")>  _
+Partial Public Class ReceiveInvoiceResponse
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private statusField As String
+    
+    Private messageField As String
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+    Public Property status() As String
+        Get
+            Return Me.statusField
+        End Get
+        Set
+            Me.statusField = value
+            Me.RaisePropertyChanged("status")
+        End Set
+    End Property
+    
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute(Order:=1)>  _
+    Public Property message() As String
+        Get
+            Return Me.messageField
+        End Get
+        Set
+            Me.messageField = value
+            Me.RaisePropertyChanged("message")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        Dim handler As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+        If (Not (handler) Is Nothing) Then
+            handler(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End If
+    End Sub
+End Class
