@@ -84,7 +84,7 @@ Public Class InvoiceRegistryService
         ElseIf Not contracts.TryGetValue(q.receiver_regcode, receiver) OrElse receiver.OnlySendEinvoice Then
             Return Fill(Of T)("ERROR", "receiver " & q.receiver_regcode & " has no forwarding contract that accepts e-invoices")
         ElseIf invoices.Any(Function(i) i.Query.sender_regcode = q.sender_regcode AndAlso i.Query.sender_invoice_id = q.sender_invoice_id) Then
-            Return Fill(Of T)("ERROR", "invoice " & q.sender_invoice_id & " of sender " & q.sender_regcode & " has already been forwarded")
+            Return Fill(Of T)("ERROR", "invoice " & q.sender_invoice_id & " has already been forwarded")
         End If
         Dim stored As New StoredInvoice With {.Id = (invoices.Count + 1).ToString(), .Query = q, .Received = Date.UtcNow, .Status = "FORWARDED"}
         invoices.Add(stored)
